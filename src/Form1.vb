@@ -580,6 +580,8 @@ Public Class Form1
                 Dim response As HttpWebResponse = request.GetResponse()
                 Dim streamIn As New StreamReader(response.GetResponseStream())
                 Dim responseString As String = streamIn.ReadToEnd()
+                ' Frees the connection; Mono keeps two per host, so the third refresh would wait on one.
+                response.Close()
                 Dim xmlResponse As XDocument = XDocument.Parse(responseString)
                 ' Descendants("Name") only matches elements with no namespace. If nothing matches,
                 ' FirstOrDefault returns Nothing, .Value throws, and the Catch shows "Unbekannt.".
