@@ -10,7 +10,7 @@ Module INIDatei
     Public Function GetPrivateProfileString(ByVal section As String, ByVal key As String, ByVal defaultValue As String, ByRef returnedString As String, ByVal size As Integer, ByVal fileName As String) As Integer
         Dim value As String = Nothing
         If IO.File.Exists(fileName) Then
-            Dim keys As IniParser.Model.KeyDataCollection = NewParser().ReadFile(fileName, FileEncoding)(section)
+            Dim keys As IniParser.Model.KeyDataCollection = New IniParser.FileIniDataParser().ReadFile(fileName, FileEncoding)(section)
             If keys IsNot Nothing Then value = keys(key)
         End If
         If value Is Nothing Then value = defaultValue
@@ -21,18 +21,13 @@ Module INIDatei
     End Function
 
     Public Sub WritePrivateProfileString(ByVal section As String, ByVal key As String, ByVal value As String, ByVal fileName As String)
-        Dim parser As IniParser.FileIniDataParser = NewParser()
+        Dim parser As New IniParser.FileIniDataParser()
         Dim data As IniParser.Model.IniData = If(IO.File.Exists(fileName), parser.ReadFile(fileName, FileEncoding), New IniParser.Model.IniData())
         data.Sections.AddSection(section)
         data(section)(key) = value
+        ' Writes "key=value" as the Windows functions do.
+        data.Configuration.AssigmentSpacer = ""
         parser.WriteFile(fileName, data, FileEncoding)
     End Sub
-
-    ' Writes "key=value" as the Windows functions do.
-    Private Function NewParser() As IniParser.FileIniDataParser
-        Dim parser As New IniParser.FileIniDataParser()
-        parser.Parser.Configuration.AssigmentSpacer = ""
-        Return parser
-    End Function
 
 End Module
