@@ -31,6 +31,8 @@ Module Router
         Console.WriteLine("Router stand-in: serving " & dataFolder)
         Do
             Dim context As HttpListenerContext = http.GetContext()
+            ' No connection is kept open, so a client never waits on one that a restart has closed.
+            context.Response.KeepAlive = False
             Try
                 If context.Request.Url.Port = 80 Then
                     AnswerTr069(context)
