@@ -17,7 +17,11 @@ Module Router
         Dim rpcThread As New Threading.Thread(Sub()
                                                   Do
                                                       Using client As TcpClient = rpc.AcceptTcpClient()
-                                                          AnswerXmlRpc(client.GetStream())
+                                                          Try
+                                                              AnswerXmlRpc(client.GetStream())
+                                                          Catch ex As Exception
+                                                              Console.WriteLine(ex.Message)
+                                                          End Try
                                                       End Using
                                                   Loop
                                               End Sub)
@@ -31,7 +35,7 @@ Module Router
         Console.WriteLine("Router stand-in: serving " & dataFolder)
         Do
             Dim context As HttpListenerContext = http.GetContext()
-            ' No connection is kept open, so a client never waits on one that a restart has closed.
+            ' No connection is kept open, so a client never reuses one that a restart of the stand-in closed.
             context.Response.KeepAlive = False
             Try
                 If context.Request.Url.Port = 80 Then
