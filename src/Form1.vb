@@ -605,7 +605,7 @@ Public Class Form1
     ''' MB1 stays disabled until TR64_Tick runs. If the ping in TR32_Tick throws, the chain ends
     ''' there and the button stays disabled.
     ''' </summary>
-    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MB1.Click
+    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MB1.Click, MB2.Click
         Try
 
             MB1.Enabled = False

@@ -48,7 +48,7 @@ Public Class JobTests
     End Sub
 
     <Fact>
-    Public Sub Refresh_ShowsTheRoutersData_AtStartAndOnAktualisieren()
+    Public Sub Refresh_ShowsTheRoutersData_AtStartAndOnBothAktualisierenButtons()
         RunOnUiThread(Sub() WithRefreshedMainWindow(Nothing,
             Sub(main, data)
                 Assert.Equal({"Manufacturer: Example Networks Ltd."}, Messages)
@@ -69,6 +69,12 @@ Public Class JobTests
                 Assert.True(WaitFor(Function() main.Fritz_Device.Text = "Renamed Router" AndAlso RefreshEnded(main)), main.DSL_Status.Text)
                 Assert.Equal(2, Messages.Count)
                 Assert.Equal("Verbunden: TR064.", main.DSL_Status.Text)
+
+                File.WriteAllText(description, File.ReadAllText(description).Replace("Renamed Router", "DSL Tab Router"))
+                main.MTC1.SelectedTab = main.TabPage2
+                main.MB2.PerformClick()
+                Assert.True(WaitFor(Function() main.Fritz_Device.Text = "DSL Tab Router" AndAlso RefreshEnded(main)), main.DSL_Status.Text)
+                Assert.Equal(3, Messages.Count)
             End Sub))
     End Sub
 
