@@ -1,5 +1,6 @@
 Imports System.Security.Principal
 Imports System.Security.AccessControl
+Imports System.Security.Cryptography
 Imports Microsoft.VisualBasic.FileIO
 Imports System.IO
 Imports System.Runtime.InteropServices
@@ -241,12 +242,12 @@ Public Class Form1
             Dim apiUrl = "https://example.com/api/products/"
             Dim productId = "12345"
             ' Both values come from the [TR064] section of token.bin. A missing key yields the
-            ' default "".
+            ' default "". The login window keeps the password there protected for this user.
             Dim FBUser As String = INI_ReadValueFromFile("TR064", "User", "", ".\sys-bin\tr064\token.bin")
             Dim FBPass As String = INI_ReadValueFromFile("TR064", "Pass", "", ".\sys-bin\tr064\token.bin")
             DSL_Status.Text = "Initialisieren  ..."
             Dim username As String = FBUser
-            Dim password As String = FBPass
+            Dim password As String = If(FBPass = "", "", Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(FBPass), Nothing, DataProtectionScope.CurrentUser)))
 
 
             ' webClient is a form field, so the header and credentials stay set across refreshes.

@@ -2,6 +2,7 @@ Imports Microsoft.Win32
 Imports System.Runtime.InteropServices
 Imports System.Net
 Imports System.Net.WebClient
+Imports System.Security.Cryptography
 
 
 Public Class TR64_User
@@ -71,7 +72,8 @@ Public Class TR64_User
             INIDatei.WritePrivateProfileString("Config", "Port", "49000", ".\sys-bin\tr064\token.bin")
 
             INIDatei.WritePrivateProfileString("TR064", "User", TR064_User.Text, ".\sys-bin\tr064\token.bin")
-            INIDatei.WritePrivateProfileString("TR064", "Pass", TR064_Passwort.Text, ".\sys-bin\tr064\token.bin")
+            ' The password is kept protected for this user of the computer; Form1 reads it back.
+            INIDatei.WritePrivateProfileString("TR064", "Pass", Convert.ToBase64String(ProtectedData.Protect(System.Text.Encoding.UTF8.GetBytes(TR064_Passwort.Text), Nothing, DataProtectionScope.CurrentUser)), ".\sys-bin\tr064\token.bin")
 
             My.Settings.Save()
             Form1.Show()

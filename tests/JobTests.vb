@@ -29,9 +29,16 @@ Public Class JobTests
                           login.MetroButton1.PerformClick()
 
                           Assert.True(login.IsDisposed)
-                          Assert.Single(Application.OpenForms.OfType(Of Form1)())
-                          Assert.Equal({"[Config]", "Port=49000", "[TR064]", "User=admin", "Pass=pass;word"},
-                                       File.ReadAllLines("sys-bin/tr064/token.bin").Where(Function(line) line <> ""))
+                          Dim main As Form1 = Assert.Single(Application.OpenForms.OfType(Of Form1)())
+                          Dim lines As String() = File.ReadAllLines("sys-bin/tr064/token.bin").Where(Function(line) line <> "").ToArray()
+                          Assert.Equal({"[Config]", "Port=49000", "[TR064]", "User=admin"}, lines.Take(4))
+                          ' The password is kept protected for this user, and the main window reads it back.
+                          Dim pass As String = Assert.Single(lines.Skip(4)).Substring("Pass=".Length)
+                          Assert.DoesNotContain("pass;word", pass)
+                          Assert.Equal("pass;word", Text.Encoding.UTF8.GetString(Security.Cryptography.ProtectedData.Unprotect(Convert.FromBase64String(pass), Nothing, Security.Cryptography.DataProtectionScope.CurrentUser)))
+                          Assert.True(WaitFor(Function() main.DSL_Status.Text = "Fehler: Verbindung zur Fritzbox fehlgeschlagen. {com=TR64desc}"), main.DSL_Status.Text)
+                          Dim client As Net.WebClient = GetType(Form1).GetField("webClient", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main)
+                          Assert.Equal("pass;word", CType(client.Credentials, Net.NetworkCredential).Password)
                       End Sub)
     End Sub
 
