@@ -297,13 +297,16 @@ Public Class Form1
                 ' A VB array bound of 2048 gives 2049 bytes.
                 Dim responseBytes(2048) As Byte
                 Dim responseText As String = ""
-                ' Reading continues until the peer closes the connection. No timeout is set, and
-                ' this runs on the UI thread.
+                ' This runs on the UI thread: reading ends with the answer, even if the router keeps
+                ' the connection open, and a router that sends nothing for 5 s ends it with an error.
+                networkStream.ReadTimeout = 5000
                 Dim bytesRead As Int32 = networkStream.Read(responseBytes, 0, responseBytes.Length)
                 While bytesRead > 0
                     responseText += System.Text.Encoding.UTF8.GetString(responseBytes, 0, bytesRead)
+                    If responseText.Contains("</methodResponse>") Then Exit While
                     bytesRead = networkStream.Read(responseBytes, 0, responseBytes.Length)
                 End While
+                tcpClient.Close()
                 Dim responseDoc As New XmlDocument()
 
                 responseDoc.LoadXml(responseText)
@@ -517,7 +520,7 @@ Public Class Form1
                     nsManager.AddNamespace("tns", "urn:dslforum-org:cwmp-1-0")
                     Dim actionNode = xmlDoc.SelectSingleNode("//tns:action[tns:name='SetMyFRITZ']", nsManager)
                     If actionNode IsNot Nothing Then
-                        Dim setMyFRITZAction As String = actionNode.ToString()
+                        Dim setMyFRITZAction As String = actionNode.SelectSingleNode(".//tns:relatedStateVariable", nsManager).InnerText
 
                         If setMyFRITZAction = "Enabled" Then
                             MCB2.Text = "Aktiviert"
@@ -559,7 +562,7 @@ Public Class Form1
                 Dim username As String = TR64_User.TR064_User.Text
                 Dim password As String = TR64_User.TR064_Passwort.Text
 
-                Dim soapEnvelope As String = "<?xml version=""1.0"" encoding=""UTF-8""?><SOAP-ENV:Envelope xmlns:SOAP-ENV=""http://schemas.xmlsoap.org/soap/envelope/"" xmlns:SOAP-ENC=""http://schemas.xmlsoap.org/soap/encoding/"" xmlns:xsi=""http://www.w3.org/1999/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/1999/XMLSchema""><SOAP-ENV:Body><cwmp:GetParameterValues><ParameterNames>InternetGatewayDevice.WANDevice.1.WANConnectionDevice.1.WANPPPConnection.1.Name,InternetGatewayDevice.WANDevice.1.WANConnectionDevice.1.WANPPPConnection.1.Status,InternetGatewayDevice.WANDevice.1.WANConnectionDevice.1.WANPPPConnection.1.LastConnectionError</ParameterNames></cwmp:GetParameterValues></SOAP-ENV:Body></SOAP-ENV:Envelope>"
+                Dim soapEnvelope As String = "<?xml version=""1.0"" encoding=""UTF-8""?><SOAP-ENV:Envelope xmlns:SOAP-ENV=""http://schemas.xmlsoap.org/soap/envelope/"" xmlns:SOAP-ENC=""http://schemas.xmlsoap.org/soap/encoding/"" xmlns:xsi=""http://www.w3.org/1999/XMLSchema-instance"" xmlns:xsd=""http://www.w3.org/1999/XMLSchema"" xmlns:cwmp=""urn:dslforum-org:cwmp-1-0""><SOAP-ENV:Body><cwmp:GetParameterValues><ParameterNames>InternetGatewayDevice.WANDevice.1.WANConnectionDevice.1.WANPPPConnection.1.Name,InternetGatewayDevice.WANDevice.1.WANConnectionDevice.1.WANPPPConnection.1.Status,InternetGatewayDevice.WANDevice.1.WANConnectionDevice.1.WANPPPConnection.1.LastConnectionError</ParameterNames></cwmp:GetParameterValues></SOAP-ENV:Body></SOAP-ENV:Envelope>"
                 Dim request As HttpWebRequest = WebRequest.Create(startUrl)
                 request.Method = "POST"
                 request.ContentType = "text/xml; charset=utf-8"

@@ -66,6 +66,7 @@ Public Class JobTests
                 Assert.Equal("100742", main.MCB3.Text)
                 Assert.Equal("EXN-0001-4711", main.MCB4.Text)
                 Assert.Equal("Aktiviert", main.MCB1.Text)
+                Assert.Equal("Aktiviert", main.MCB2.Text)
                 Assert.Equal("Name: Internet" & Environment.NewLine & "Status: Connected", main.DSL_Modem.Text)
                 Assert.Equal({"deviceconfigSCPD.xml", "deviceinfoSCPD.xml", "lanconfigsecuritySCPD.xml", "layer3forwardingSCPD.xml", "mgmsrvSCPD.xml", "tr64desc.xml", "x_myfritzSCPD.xml"},
                              Directory.GetFiles("sys-bin/tr064").Select(Function(file) Path.GetFileName(file)).OrderBy(Function(name) name, StringComparer.Ordinal))

@@ -82,7 +82,8 @@ Module Router
         Using reader As New StreamReader(context.Request.InputStream)
             body = reader.ReadToEnd()
         End Using
-        Dim names As String = RegularExpressions.Regex.Match(body, "<ParameterNames>(.*?)</ParameterNames>", RegularExpressions.RegexOptions.Singleline).Groups(1).Value
+        ' A request that is not well-formed XML throws here and is answered with status 500.
+        Dim names As String = XDocument.Parse(body)...<cwmp:GetParameterValues>.<ParameterNames>.Value
         Dim values As New Dictionary(Of String, String)
         For Each parameter As XmlNode In DeviceDescription().SelectNodes("//Parameter")
             values(parameter.SelectSingleNode("Name").InnerText) = parameter.SelectSingleNode("Value").InnerText
@@ -109,15 +110,22 @@ Module Router
         Return soap.ToString()
     End Function
 
-    ' The client sends no length and reads the answer until the connection closes.
+    ' The client sends no length: a call ends with </methodCall>. Like a server that keeps its
+    ' connections, it answers each call and waits for the next one until the client closes.
     Private Sub AnswerXmlRpc(stream As NetworkStream)
-        Dim request As String = ""
         Dim buffer(4095) As Byte
         Do
-            Dim count As Integer = stream.Read(buffer, 0, buffer.Length)
-            If count = 0 Then Exit Do
-            request &= Encoding.UTF8.GetString(buffer, 0, count)
-        Loop Until request.Contains("</methodCall>")
+            Dim request As String = ""
+            Do
+                Dim count As Integer = stream.Read(buffer, 0, buffer.Length)
+                If count = 0 Then Return
+                request &= Encoding.UTF8.GetString(buffer, 0, count)
+            Loop Until request.Contains("</methodCall>")
+            AnswerXmlRpcCall(stream, request)
+        Loop
+    End Sub
+
+    Private Sub AnswerXmlRpcCall(stream As NetworkStream, request As String)
         Dim method As String = RegularExpressions.Regex.Match(request, "<methodName>(.*?)</methodName>").Groups(1).Value
         Dim response As XElement
         If method = "DeviceInfo1.GetInfo" Then
