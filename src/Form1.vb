@@ -126,7 +126,7 @@ Public Class Form1
             ML1.ForeColor = Color.Black
             ML2.ForeColor = Color.Black
             ML1.BackColor = Color.Transparent
-            ML1.BackColor = Color.Transparent
+            ML2.BackColor = Color.Transparent
             DSL_Status.ForeColor = Color.Black
             Fritz_Model.ForeColor = Color.White
             Fritz_Device.ForeColor = Color.Black
@@ -468,7 +468,7 @@ Public Class Form1
                         ' The build must be added before Text is set. In a DropDownList, setting
                         ' Text only selects an item that already exists. The designer's "N/A"
                         ' placeholder is removed afterwards.
-                        MCB3.Items.Add(classInfoNode)
+                        If Not MCB3.Items.Contains(classInfoNode) Then MCB3.Items.Add(classInfoNode)
                         MCB3.Text = classInfoNode
                         MCB3.Items.Remove("N/A")
                     Else
@@ -476,7 +476,7 @@ Public Class Form1
                     End If
 
                 Catch ex9 As Exception
-                    MsgBox("")
+                    MsgBox(ex9.Message)
                 End Try
 
 
@@ -535,7 +535,7 @@ Public Class Form1
 
 
             Catch ex9 As Exception
-                MsgBox("Fehler beim Herunterladen der TR64-Datei: " & ex.Message)
+                MsgBox("Fehler beim Herunterladen der TR64-Datei: " & ex9.Message)
             End Try
 
             ' This is outside the download Try, so it runs even if that block threw.
@@ -547,7 +547,7 @@ Public Class Form1
 
                 If nodes.Count > 0 Then
                     Dim classInfoNode As String = nodes(0).InnerText
-                    MCB4.Items.Add(classInfoNode)
+                    If Not MCB4.Items.Contains(classInfoNode) Then MCB4.Items.Add(classInfoNode)
                     MCB4.Text = classInfoNode
                     MCB4.Items.Remove("N/A")
                 Else
