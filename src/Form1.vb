@@ -153,17 +153,8 @@ Public Class Form1
         ' Writes Device and Version into the [Firmware] section. The relative path resolves
         ' against the current working directory.
         Try
-            Dim value3 As String = "Firmware"
-            Dim value2 As String = "Device"
-            Dim value1 As String = My.Application.Info.Title.ToString
-            Dim value As String = ".\sys-bin\Firmware.bin"
-            INIDatei.WritePrivateProfileString(value3, value2, value1, value)
-
-            value = "Firmware"
-            value1 = "Version"
-            value2 = My.Application.Info.Version.ToString
-            value3 = ".\sys-bin\Firmware.bin"
-            INIDatei.WritePrivateProfileString(value, value1, value2, value3)
+            INIDatei.WritePrivateProfileString("Firmware", "Device", My.Application.Info.Title, ".\sys-bin\Firmware.bin")
+            INIDatei.WritePrivateProfileString("Firmware", "Version", My.Application.Info.Version.ToString, ".\sys-bin\Firmware.bin")
 
         Catch ex As Exception
         End Try
@@ -329,67 +320,39 @@ Public Class Form1
                 Try
                     client1.DownloadFile("http://fritz.box:49000/tr64desc.xml", ".\sys-bin\tr064\tr64desc.xml")
                 Catch ex4 As Exception
-                    Dim value3 As String = "Error"
-                    Dim value2 As String = My.Computer.Clock.LocalTime
-                    Dim value1 As String = "Download=tr64desc.xml"
-                    Dim value As String = ".\sys-bin\log\Error.log"
-                    INIDatei.WritePrivateProfileString(value3, value2, value1, value)
+                    INIDatei.WritePrivateProfileString("Error", My.Computer.Clock.LocalTime, "Download=tr64desc.xml", ".\sys-bin\log\Error.log")
                 End Try
 
                 'Device Daten und APIs
                 Try
                     client1.DownloadFile("http://fritz.box:49000/deviceinfoSCPD.xml", ".\sys-bin\tr064\deviceinfoSCPD.xml")
                 Catch ex5 As Exception
-                    Dim value3 As String = "Error"
-                    Dim value2 As String = My.Computer.Clock.LocalTime
-                    Dim value1 As String = "Download=deviceinfoSCPD.xml"
-                    Dim value As String = ".\sys-bin\log\Error.log"
-                    INIDatei.WritePrivateProfileString(value3, value2, value1, value)
+                    INIDatei.WritePrivateProfileString("Error", My.Computer.Clock.LocalTime, "Download=deviceinfoSCPD.xml", ".\sys-bin\log\Error.log")
                 End Try
                 Try
                     client1.DownloadFile("http://fritz.box:49000/deviceconfigSCPD.xml", ".\sys-bin\tr064\deviceconfigSCPD.xml")
                 Catch ex6 As Exception
-                    Dim value3 As String = "Error"
-                    Dim value2 As String = My.Computer.Clock.LocalTime
-                    Dim value1 As String = "Download=deviceconfigSCPD.xml"
-                    Dim value As String = ".\sys-bin\log\Error.log"
-                    INIDatei.WritePrivateProfileString(value3, value2, value1, value)
+                    INIDatei.WritePrivateProfileString("Error", My.Computer.Clock.LocalTime, "Download=deviceconfigSCPD.xml", ".\sys-bin\log\Error.log")
                 End Try
                 Try
                     client1.DownloadFile("http://fritz.box:49000/layer3forwardingSCPD.xml", ".\sys-bin\tr064\layer3forwardingSCPD.xml")
                 Catch ex7 As Exception
-                    Dim value3 As String = "Error"
-                    Dim value2 As String = My.Computer.Clock.LocalTime
-                    Dim value1 As String = "Download=layer3forwardingSCPD.xml"
-                    Dim value As String = ".\sys-bin\log\Error.log"
-                    INIDatei.WritePrivateProfileString(value3, value2, value1, value)
+                    INIDatei.WritePrivateProfileString("Error", My.Computer.Clock.LocalTime, "Download=layer3forwardingSCPD.xml", ".\sys-bin\log\Error.log")
                 End Try
                 Try
                     client1.DownloadFile("http://fritz.box:49000/lanconfigsecuritySCPD.xml", ".\sys-bin\tr064\lanconfigsecuritySCPD.xml")
                 Catch ex8 As Exception
-                    Dim value3 As String = "Error"
-                    Dim value2 As String = My.Computer.Clock.LocalTime
-                    Dim value1 As String = "Download=lanconfigsecuritySCPD.xml"
-                    Dim value As String = ".\sys-bin\log\Error.log"
-                    INIDatei.WritePrivateProfileString(value3, value2, value1, value)
+                    INIDatei.WritePrivateProfileString("Error", My.Computer.Clock.LocalTime, "Download=lanconfigsecuritySCPD.xml", ".\sys-bin\log\Error.log")
                 End Try
                 Try
                     client1.DownloadFile("http://fritz.box:49000/mgmsrvSCPD.xml", ".\sys-bin\tr064\mgmsrvSCPD.xml")
                 Catch ex9 As Exception
-                    Dim value3 As String = "Error"
-                    Dim value2 As String = My.Computer.Clock.LocalTime
-                    Dim value1 As String = "Download=mgmsrvSCPD.xml"
-                    Dim value As String = ".\sys-bin\log\Error.log"
-                    INIDatei.WritePrivateProfileString(value3, value2, value1, value)
+                    INIDatei.WritePrivateProfileString("Error", My.Computer.Clock.LocalTime, "Download=mgmsrvSCPD.xml", ".\sys-bin\log\Error.log")
                 End Try
                 Try
                     client1.DownloadFile("http://fritz.box:49000/x_myfritzSCPD.xml", ".\sys-bin\tr064\x_myfritzSCPD.xml")
                 Catch ex10 As Exception
-                    Dim value3 As String = "Error"
-                    Dim value2 As String = My.Computer.Clock.LocalTime
-                    Dim value1 As String = "Download=x_myfritzSCPD.xml"
-                    Dim value As String = ".\sys-bin\log\Error.log"
-                    INIDatei.WritePrivateProfileString(value3, value2, value1, value)
+                    INIDatei.WritePrivateProfileString("Error", My.Computer.Clock.LocalTime, "Download=x_myfritzSCPD.xml", ".\sys-bin\log\Error.log")
                 End Try
 
 
