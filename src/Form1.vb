@@ -51,8 +51,8 @@ Public Class Form1
     Public Function INI_ReadValueFromFile(ByVal strSection As String, ByVal strKey As String, ByVal strDefault As String, ByVal strFile As String) As String
         Dim sData As String
         sData = Space(1024)
-        Dim nLenght As Integer = INIDatei.GetPrivateProfileString(strSection, strKey, strDefault, sData, sData.Length, strFile)
-        Return sData.Substring(0, nLenght)
+        Dim length As Integer = INIDatei.GetPrivateProfileString(strSection, strKey, strDefault, sData, sData.Length, strFile)
+        Return sData.Substring(0, length)
     End Function
 
     ''' <summary>
@@ -68,8 +68,8 @@ Public Class Form1
         Dim ns As XNamespace = doc.Root.GetNamespaceOfPrefix("xmlns")
 
         Dim xpath As String = "//*[local-name()='status']/*[local-name()='dsl']/*[local-name()='info']/*[local-name()='GetInfo']/*[local-name()='NewStatusInfo']/*[local-name()='showtimeStart']"
-        Dim dslConnectionStatus As String = doc.XPathSelectElement(xpath, New XmlNamespaceManager(New NameTable())).Value
-        Return dslConnectionStatus
+        Dim showtimeStart As String = doc.XPathSelectElement(xpath, New XmlNamespaceManager(New NameTable())).Value
+        Return showtimeStart
     End Function
 
     ''' <summary>
@@ -372,11 +372,11 @@ Public Class Form1
                     Dim xmlDoc As XmlDocument = New XmlDocument()
                     xmlDoc.Load(".\sys-bin\tr064\tr64desc.xml")
 
-                    Dim modelComps As XmlNodeList = xmlDoc.GetElementsByTagName("friendlyName")
+                    Dim friendlyNames As XmlNodeList = xmlDoc.GetElementsByTagName("friendlyName")
 
-                    If modelComps.Count > 0 Then
-                        Dim modelComp As String = modelComps(0).InnerText
-                        Fritz_Device.Text = modelComp
+                    If friendlyNames.Count > 0 Then
+                        Dim friendlyName As String = friendlyNames(0).InnerText
+                        Fritz_Device.Text = friendlyName
                     Else
 
                         MsgBox("Das Element Buildnumber wurde nicht gefunden.")
@@ -394,21 +394,21 @@ Public Class Form1
                     Dim xmlDoc As XmlDocument = New XmlDocument()
                     xmlDoc.Load(".\sys-bin\tr064\tr64desc.xml")
 
-                    Dim nodesver As XmlNodeList = xmlDoc.GetElementsByTagName("Display")
-                    Dim nodesmin As XmlNodeList = xmlDoc.GetElementsByTagName("Minor")
-                    Dim nodespa As XmlNodeList = xmlDoc.GetElementsByTagName("Patch")
+                    Dim displayNodes As XmlNodeList = xmlDoc.GetElementsByTagName("Display")
+                    Dim minorNodes As XmlNodeList = xmlDoc.GetElementsByTagName("Minor")
+                    Dim patchNodes As XmlNodeList = xmlDoc.GetElementsByTagName("Patch")
 
 
                     ' Only the Minor count is checked. If Display or Patch is missing, indexing
                     ' throws into the empty Catch and Fritz_Version keeps "0 / 0". Example:
                     ' Display "1.2", Minor "2", Patch "0" gives "1.2", then "(2.0)" on the next
                     ' line.
-                    If nodesmin.Count > 0 Then
-                        Dim classInfoNodever As String = nodesver(0).InnerText
-                        Dim classInfeNodemin As String = nodesmin(0).InnerText
-                        Dim classInfeNodepa As String = nodespa(0).InnerText
+                    If minorNodes.Count > 0 Then
+                        Dim display As String = displayNodes(0).InnerText
+                        Dim minor As String = minorNodes(0).InnerText
+                        Dim patch As String = patchNodes(0).InnerText
 
-                        Fritz_Version.Text = classInfoNodever & vbNewLine & "(" & classInfeNodemin & "." & classInfeNodepa & ")" & vbNewLine
+                        Fritz_Version.Text = display & vbNewLine & "(" & minor & "." & patch & ")" & vbNewLine
 
                     Else
                         P2.BackColor = Color.Yellow
@@ -427,12 +427,12 @@ Public Class Form1
                     Dim nodes As XmlNodeList = xmlDoc.GetElementsByTagName("Buildnumber")
 
                     If nodes.Count > 0 Then
-                        Dim classInfoNode As String = nodes(0).InnerText
+                        Dim buildNumber As String = nodes(0).InnerText
                         ' The build must be added before Text is set. In a DropDownList, setting
                         ' Text only selects an item that already exists. The designer's "N/A"
                         ' placeholder is removed afterwards.
-                        If Not MCB3.Items.Contains(classInfoNode) Then MCB3.Items.Add(classInfoNode)
-                        MCB3.Text = classInfoNode
+                        If Not MCB3.Items.Contains(buildNumber) Then MCB3.Items.Add(buildNumber)
+                        MCB3.Text = buildNumber
                         MCB3.Items.Remove("N/A")
                     Else
                         MCB3.Text = "N/A"
@@ -454,14 +454,14 @@ Public Class Form1
 
                     If nodes.Count > 0 Then
 
-                        Dim classInfoNode As String = nodes(0).InnerText
-                        If classInfoNode = "TR069FirmwareDownloadEnabled" Then
+                        Dim stateVariable As String = nodes(0).InnerText
+                        If stateVariable = "TR069FirmwareDownloadEnabled" Then
                             MCB1.Text = "Aktiviert"
                         End If
-                        If classInfoNode = "TR069FirmwareDownloadDisabled" Then
+                        If stateVariable = "TR069FirmwareDownloadDisabled" Then
                             MCB1.Text = "Deaktiviert"
                         End If
-                        If classInfoNode = "URL" Then
+                        If stateVariable = "URL" Then
                             MCB1.Text = "N/A"
                         End If
                     Else
@@ -483,9 +483,9 @@ Public Class Form1
                     nsManager.AddNamespace("tns", "urn:dslforum-org:cwmp-1-0")
                     Dim actionNode = xmlDoc.SelectSingleNode("//tns:action[tns:name='SetMyFRITZ']", nsManager)
                     If actionNode IsNot Nothing Then
-                        Dim setMyFRITZAction As String = actionNode.SelectSingleNode(".//tns:relatedStateVariable", nsManager).InnerText
+                        Dim stateVariable As String = actionNode.SelectSingleNode(".//tns:relatedStateVariable", nsManager).InnerText
 
-                        If setMyFRITZAction = "Enabled" Then
+                        If stateVariable = "Enabled" Then
                             MCB2.Text = "Aktiviert"
 
                         End If
@@ -509,9 +509,9 @@ Public Class Form1
                 Dim nodes As XmlNodeList = xmlDoc.GetElementsByTagName("serialNumber")
 
                 If nodes.Count > 0 Then
-                    Dim classInfoNode As String = nodes(0).InnerText
-                    If Not MCB4.Items.Contains(classInfoNode) Then MCB4.Items.Add(classInfoNode)
-                    MCB4.Text = classInfoNode
+                    Dim serialNumber As String = nodes(0).InnerText
+                    If Not MCB4.Items.Contains(serialNumber) Then MCB4.Items.Add(serialNumber)
+                    MCB4.Text = serialNumber
                     MCB4.Items.Remove("N/A")
                 Else
                     MCB4.Text = "N/A"
@@ -601,8 +601,8 @@ Public Class Form1
             Dim nodes As XmlNodeList = xmlDoc.GetElementsByTagName("Buildnumber")
 
             If nodes.Count > 0 Then
-                Dim classInfoNode As String = nodes(0).InnerText
-                MsgBox(classInfoNode)
+                Dim buildNumber As String = nodes(0).InnerText
+                MsgBox(buildNumber)
             Else
 
                 MsgBox("Das Element Buildnumber wurde nicht gefunden.")
@@ -668,7 +668,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub MetroButton1_Click_1(sender As Object, e As EventArgs) Handles MB4.Click
+    Private Sub MetroButton4_Click(sender As Object, e As EventArgs) Handles MB4.Click
         Try
             TR64dESC.ShowDialog()
 
