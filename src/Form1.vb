@@ -237,13 +237,12 @@ Public Class Form1
             Dim FBUser As String = INI_ReadValueFromFile("TR064", "User", "", ".\sys-bin\tr064\token.bin")
             Dim FBPass As String = INI_ReadValueFromFile("TR064", "Pass", "", ".\sys-bin\tr064\token.bin")
             DSL_Status.Text = "Initialisieren  ..."
-            Dim username As String = FBUser
             Dim password As String = If(FBPass = "", "", Encoding.UTF8.GetString(ProtectedData.Unprotect(Convert.FromBase64String(FBPass), Nothing, DataProtectionScope.CurrentUser)))
 
 
             ' webClient is a form field, so the header and credentials stay set across refreshes.
             webClient.Headers("Accept") = "application/json"
-            webClient.Credentials = New NetworkCredential(username, password)
+            webClient.Credentials = New NetworkCredential(FBUser, password)
             Dim jsonString As String = ""
             Try
                 jsonString = webClient.DownloadString(apiUrl & productId)

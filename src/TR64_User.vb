@@ -60,8 +60,7 @@ Public Class TR64_User
         Catch ex As Exception
         End Try
         Try
-            Dim ss_ As String = INI_ReadValueFromFile("TR064", "User", "", ".\sys-bin\tr064\token.bin")
-            TR064_User.Text = ss_
+            TR064_User.Text = INI_ReadValueFromFile("TR064", "User", "", ".\sys-bin\tr064\token.bin")
 
         Catch ex As Exception
         End Try
