@@ -95,10 +95,10 @@ Public Class Form1
             StartPosition = FormStartPosition.CenterScreen
 
             Fritz_Model.TextAlign = ContentAlignment.MiddleLeft
-            App_OEM.Text = My.Application.Info.Copyright.ToString
+            App_OEM.Text = My.Application.Info.Copyright
             App_Version.Text = "Version: " & My.Application.Info.Version.ToString
-            App_Name.Text = My.Application.Info.Title.ToString & " (Beta)"
-            Fritz_Model.Text = My.Application.Info.Title.ToString & " (Beta)"
+            App_Name.Text = My.Application.Info.Title & " (Beta)"
+            Fritz_Model.Text = My.Application.Info.Title & " (Beta)"
 
             App_Branding.Text = "AVM Computersysteme Vertriebs GmbH © | meltavio-studio ©"
         Catch ex As Exception
