@@ -65,7 +65,6 @@ Public Class Form1
         Dim tr64descContent As String = New System.Net.WebClient().DownloadString(tr64descUrl)
 
         Dim doc As XDocument = XDocument.Parse(tr64descContent)
-        Dim ns As XNamespace = doc.Root.GetNamespaceOfPrefix("xmlns")
 
         Dim xpath As String = "//*[local-name()='status']/*[local-name()='dsl']/*[local-name()='info']/*[local-name()='GetInfo']/*[local-name()='NewStatusInfo']/*[local-name()='showtimeStart']"
         Dim showtimeStart As String = doc.XPathSelectElement(xpath, New XmlNamespaceManager(New NameTable())).Value

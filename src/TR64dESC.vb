@@ -79,9 +79,6 @@ Public Class TR64dESC
         ' XDocument erstellen und den XML-Inhalt zuweisen
         Dim xDoc As XDocument = XDocument.Parse(xmlContent)
 
-        ' Namespace des XML-Dokuments ermitteln (nur, falls vorhanden und bekannt)
-        Dim ns As XNamespace = xDoc.Root.GetNamespaceOfPrefix("xmlns")
-
         ' XPath-Ausdruck definieren, der den Namespace und local-name() verwendet
         Dim xpathExpression As String = "//*[local-name()='status']/*[local-name()='dsl']/*[local-name()='info']/*[local-name()='GetInfo']/*[local-name()='NewStatusInfo']/*[local-name()='showtimeStart']"
 
